@@ -1,0 +1,181 @@
+Imports System.Net
+Imports System.IO
+Imports System.Text
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Values are OLE command identifiers and must keep these exact numbers.
+    ''' </summary>
+    Private Enum Exec
+        OLECMDID_OPTICAL_ZOOM = 63&  ' (&H3F)
+    End Enum
+    ''' <summary>
+    ''' Members take the implicit values 0 to 3 in OLECMDEXECOPT order, so they must not be
+    ''' reordered.
+    ''' </summary>
+    Private Enum ExecOpt
+        OLECMDEXECOPT_DODEFAULT
+        OLECMDEXECOPT_PROMPTUSER
+        OLECMDEXECOPT_DONTPROMPTUSER
+        OLECMDEXECOPT_SHOWHELP
+    End Enum
+
+    ''' <summary>
+    ''' Imports an update file. A decrypted line naming a .dat file selects the target file, and the
+    ''' lines after it are appended to that file.
+    ''' </summary>
+    Private Sub ManuelGüncellemeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ManuelGüncellemeToolStripMenuItem.Click
+        WebBrowser1.Visible = False
+        OpenDialog.Filter = "Update File |*.upd;|Tümü (*.*)|*.*"
+        Dim deger As Boolean = False
+        If OpenDialog.ShowDialog = DialogResult.OK Then
+            If OpenDialog.FileName = "" Then Exit Sub
+            Try
+                ' Before importing, every .dat under the startup folder and its subfolders is
+                ' deleted unless its path contains "guncel". An access error stops the deleting
+                ' but not the import.
+                Dim dosya As String() = Directory.GetFiles(Application.StartupPath + "\", "*.dat", IO.SearchOption.AllDirectories)
+                Dim d1 As String
+                Dim dd1 As Integer
+                For dd1 = 0 To dosya.Length - 1 Step +1
+                    d1 = dosya(dd1)
+                    If d1.ToString.Contains("guncel") Then
+                    Else
+                        IO.File.Delete(d1)
+                    End If
+                Next
+            Catch ex As UnauthorizedAccessException
+            End Try
+            Dim yol As New System.IO.FileStream(OpenDialog.FileName, System.IO.FileMode.Open)
+            ' Code page 28599 is ISO-8859-9, the same encoding used when channel files are
+            ' written.
+            Dim okuyucu As New StreamReader(DirectCast(yol, Stream), Encoding.GetEncoding(28599))
+            Dim filay As String
+            Dim der As Integer
+            Do While Not okuyucu.Peek() = -1
+                filay = okuyucu.ReadLine()
+                filay = sifre.sifrecoz(filay, "UPDATE_FILE_KEY")
+                If filay.Contains(".dat") Then
+                    ChannelId = filay
+                    ' der = 1 marks a freshly selected file, so its first line gets no leading
+                    ' line break. Each later line is preceded by one.
+                    der = 1
+                Else
+                    ' A name that resolves outside the startup folder gives Nothing, and the line
+                    ' is dropped.
+                    Dim hedef As String = KanalYolu(ChannelId)
+                    If hedef IsNot Nothing Then
+                        ' Append mode creates the file if it does not exist. The file is reopened
+                        ' and closed for every line.
+                        Dim filera As New System.IO.FileStream(hedef, System.IO.FileMode.Append)
+                        Dim maalSer As New StreamWriter(DirectCast(filera, Stream), Encoding.GetEncoding(28599))
+                        If der = 0 Then
+                            maalSer.Write(vbNewLine)
+                        End If
+                        maalSer.Write(filay)
+                        der = 0
+                        maalSer.Close()
+                    End If
+                End If
+            Loop
+            okuyucu.Close()
+            MsgBox("Updated")
+        End If
+    End Sub
+    ''' <summary>
+    ''' Returns the full path of ad only when it lies strictly inside the startup folder, else
+    ''' Nothing. Example: "a\b.dat" gives &lt;startup&gt;\a\b.dat, while "..\b.dat" or an empty name
+    ''' gives Nothing.
+    ''' </summary>
+    Private Function KanalYolu(ByVal ad As String) As String
+        Dim kok As String = IO.Path.GetFullPath(Application.StartupPath + "\")
+        Dim tam As String = IO.Path.GetFullPath(kok + ad)
+        If tam.Length > kok.Length AndAlso tam.StartsWith(kok, StringComparison.OrdinalIgnoreCase) Then
+            Return tam
+        End If
+        Return Nothing
+    End Function
+
+    Private Sub kanalyaz(ByVal kadi As String)
+        Dim belge As Integer = 1
+        Dim Filee As New System.IO.FileStream("C:\Users\Editor\Desktop\" & kadi, System.IO.FileMode.Create)
+        Dim Yaz As New StreamWriter(DirectCast(Filee, Stream), Encoding.GetEncoding(28599))
+        For Each eleman In klist
+            ' Line breaks go only between elements, so the file has no trailing break.
+            If belge = 0 Then
+                Yaz.Write(vbNewLine)
+            End If
+            Yaz.Write(eleman)
+            belge = 0
+        Next
+        Yaz.Close()
+    End Sub
+
+    ''' <summary>
+    ''' True only when the request gets an HTTP response. Error statuses, non-HTTP schemes and
+    ''' network failures all give False.
+    ''' </summary>
+    Private Function UrlExists(ByVal url As String) As Boolean
+        Dim remoteURI As WebRequest = WebRequest.Create(url)
+        Try
+            remoteURI = WebRequest.Create(url)
+            Dim webresponse As HttpWebResponse = CType(remoteURI.GetResponse(), HttpWebResponse)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    Private Sub KanalıSilToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KanalıSilToolStripMenuItem.Click
+        If ListView1.SelectedItems.Count > 0 Then
+            Dim it As Integer
+            Dim okulorg As New Collection
+            Dim okulperf As New Collection
+            ' okulorg and okulperf are index-aligned, so ListView2 needs at least as many items as
+            ' ListView1.
+            For it = 0 To ListView1.Items.Count - 1 Step +1
+                okulorg.Add(ListView1.Items.Item(it).Text)
+            Next
+            For it = 0 To ListView2.Items.Count - 1 Step +1
+                okulperf.Add(ListView2.Items.Item(it).Text)
+            Next
+            ' Removing the last remaining channel deletes mych.dat instead of leaving it empty.
+            If okulorg.Count = 1 Then
+                System.IO.File.Delete(System.Environment.GetFolderPath(System.Environment.SpecialFolder.ApplicationData) & "\Tvm\mych.dat")
+                mych = True
+                list.Getir("oyun.dat")
+                Exit Sub
+            End If
+            Dim f11 As New System.IO.FileStream(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm\mych.dat", System.IO.FileMode.Create)
+            Dim fyetkiliSay As New StreamWriter(DirectCast(f11, Stream), Encoding.GetEncoding(28599))
+            Dim sel As Integer
+            sel = ListView1.SelectedIndices(0)
+            ' Collection is 1-based while SelectedIndices is 0-based, hence it - 1. Each kept
+            ' channel is written as two encrypted lines, name then address.
+            For it = 1 To okulorg.Count Step +1
+                If it - 1 = sel Then
+                Else
+                    fyetkiliSay.WriteLine(sifre.sifrele(okulorg(it).ToString, "CHANNEL_FILE_KEY"))
+                    fyetkiliSay.WriteLine(sifre.sifrele(okulperf(it).ToString, "CHANNEL_FILE_KEY"))
+                End If
+            Next
+            fyetkiliSay.Close()
+        End If
+        mych = True
+        list.Getir("oyun.dat")
+    End Sub
+
+    Private Sub SohbetToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SohbetToolStripMenuItem.Click
+        WebBrowser1.Navigate("http://chat.example")
+    End Sub
+
+    Private Sub İletişimToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles İletişimToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://software.example/p/contact-us.html")
+    End Sub
+
+    Private Sub HomeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HomeToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://software.example")
+    End Sub
+End Class
