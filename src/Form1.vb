@@ -29,6 +29,9 @@ Partial Public Class Form1
     Dim klist As New Collection
     Dim cname As New Collection
     Public ChannelId As String
+    Public oyun, Mouse, tvicon, FavoritesMode, mych, ScrollBarsOn As Boolean
+    Public TimeStart, TimeEnd As Integer
+    Public liste, liste2 As New Collection
 
     ''' <summary>
     ''' InitializeComponent creates the controls, and the Friend WithEvents fields stay Nothing

@@ -1,0 +1,21 @@
+Public Class MainWindowTests
+    <Fact>
+    Public Sub Form1LoadsItsTitleMenusAndStartImageAndOpensItsWindows()
+        Ui.Run(Sub()
+                   Dim f As Form1 = MyProject.Forms.Form1
+                   f.Show()
+                   Assert.Equal("Advanced Tv Player", f.Text)
+                   Assert.Equal("Open Media", f.MediaAçToolStripMenuItem.Text)
+                   Assert.Equal("Record", f.YayınıToolStripMenuItem.Text)
+                   Assert.False(f.BağlantılarToolStripMenuItem.Visible)
+                   Assert.Equal("PLAY", MyProject.Forms.Form6.tt.GetToolTip(MyProject.Forms.Form6.PictureBox1))
+                   Assert.Equal(MySettings.Default.ares, f.Player.URL)
+
+                   f.CanlıTvToolStripMenuItem.PerformClick()
+                   Assert.True(MyProject.Forms.hakkında.Visible)
+                   f.PictureBox5.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.PictureBox5, {EventArgs.Empty})
+                   Assert.True(MyProject.Forms.Form3.Visible)
+                   Assert.NotNull(MyProject.Forms.Form3.Icon)
+               End Sub)
+    End Sub
+End Class
