@@ -167,6 +167,39 @@ Partial Public Class Form1
         list.Getir("oyun.dat")
     End Sub
 
+    Private Sub FavEkle_Click(sender As Object, e As EventArgs) Handles FavEkle.Click
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
+        Dim sel As Integer = ListView1.SelectedIndices(0)
+        Dim fav As New StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm\fav.dat", True, Encoding.GetEncoding(28599))
+        fav.WriteLine(sifre.sifrele(ListView1.Items(sel).Text, "CHANNEL_FILE_KEY"))
+        fav.WriteLine(sifre.sifrele(ListView2.Items(sel).Text, "CHANNEL_FILE_KEY"))
+        fav.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Writes fav.dat anew from the list without the selected channel, then shows it again.
+    ''' </summary>
+    Private Sub FavoriSil_Click(sender As Object, e As EventArgs) Handles FavoriSil.Click
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
+        Dim sel As Integer = ListView1.SelectedIndices(0)
+        Dim fav As New StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm\fav.dat", False, Encoding.GetEncoding(28599))
+        For it As Integer = 0 To ListView1.Items.Count - 1
+            If it <> sel Then
+                fav.WriteLine(sifre.sifrele(ListView1.Items(it).Text, "CHANNEL_FILE_KEY"))
+                fav.WriteLine(sifre.sifrele(ListView2.Items(it).Text, "CHANNEL_FILE_KEY"))
+            End If
+        Next
+        fav.Close()
+        list.Getir("fav.dat")
+    End Sub
+
+    ''' <summary>
+    ''' Makes the folder of my channels and favourites, which are written without creating it.
+    ''' </summary>
+    Private Sub BackgroundWorker2_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm")
+    End Sub
+
     Private Sub SohbetToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SohbetToolStripMenuItem.Click
         WebBrowser1.Navigate("http://chat.example")
     End Sub

@@ -49,17 +49,19 @@ Public Module Ui
     End Sub
 
     ''' <summary>
-    ''' Answers the next modal dialog: types text into its first text box when text is given,
-    ''' then presses its accept button. Returns the captions seen, for the test to check.
+    ''' Answers the next modal dialogs, one for each text given (one when none is): types the
+    ''' text into the dialog's first text box where it is not Nothing, then presses its accept
+    ''' button. Returns the texts of the dialogs seen, for the test to check.
     ''' </summary>
-    Public Function Answer(Optional ByVal text As String = Nothing) As List(Of String)
+    Public Function Answer(ParamArray texts As String()) As List(Of String)
         Dim seen As New List(Of String)
         Dim zaman As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler zaman.Tick, Sub()
                                    Dim f As Form = Form.ActiveForm
                                    If f Is Nothing OrElse Not f.Modal Then Exit Sub
-                                   zaman.Stop()
+                                   Dim text As String = If(seen.Count < texts.Length, texts(seen.Count), Nothing)
                                    seen.Add(Metinler(f))
+                                   If seen.Count >= texts.Length Then zaman.Stop()
                                    If text IsNot Nothing Then Ilk(Of TextBox)(f).Text = text
                                    If f.AcceptButton IsNot Nothing Then f.AcceptButton.PerformClick() Else f.Close()
                                End Sub
@@ -68,7 +70,9 @@ Public Module Ui
     End Function
 
     Private Function Metinler(ByVal c As Control) As String
-        Dim s As String = c.Text
+        ' Mono's message box draws its text instead of holding it in a control.
+        Dim mesaj = c.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim s As String = c.Text & If(mesaj Is Nothing, "", " " & mesaj.GetValue(c))
         For Each alt As Control In c.Controls
             s &= " " & Metinler(alt)
         Next
