@@ -44,6 +44,19 @@ Partial Public Class Form1
         Exit Sub
 1:
     End Sub
+    ''' <summary>
+    ''' Takes the next of the files that Guncelle found newer; after the last, hides the notice
+    ''' and shows the chosen list again from the new files.
+    ''' </summary>
+    Private Sub Downloader_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles Downloader.DownloadFileCompleted
+        If dsay < Downloads.Count Then
+            dsay = dsay + 1
+            Downloader.DownloadFileAsync(New Uri(server & Downloads(dsay)), Downloads(dsay))
+        Else
+            Label3.Visible = False
+            ComboBox1_SelectedIndexChanged(ComboBox2, EventArgs.Empty)
+        End If
+    End Sub
     Private Function IsInsideAppFolder(ByVal name As String) As Boolean
         If String.IsNullOrEmpty(name) OrElse Path.IsPathRooted(name) Then Return False
         Try

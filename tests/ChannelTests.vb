@@ -98,6 +98,7 @@ Public Class ChannelTests
                    Dim f As Form1 = Genel()
                    File.Delete(Path.Combine(Tvm, "mych.dat"))
                    Dim f3 As Form3 = MyProject.Forms.Form3
+                   f3.Show()
                    f3.TextBox1.Text = "http://tv.example/live/kanal.m3u8"
                    f3.Button1.PerformClick()
                    Assert.True(f.WebBrowser2.Visible)
