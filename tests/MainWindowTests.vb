@@ -13,7 +13,7 @@ Public Class MainWindowTests
 
                    f.CanlıTvToolStripMenuItem.PerformClick()
                    Assert.True(MyProject.Forms.hakkında.Visible)
-                   f.PictureBox5.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.PictureBox5, {EventArgs.Empty})
+                   Ui.Tikla(f.PictureBox5)
                    Assert.True(MyProject.Forms.Form3.Visible)
                    Assert.NotNull(MyProject.Forms.Form3.Icon)
                End Sub)

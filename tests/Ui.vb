@@ -39,6 +39,11 @@ Public Module Ui
         If hata IsNot Nothing Then hata.Throw()
     End Sub
 
+    ''' <summary>Clicks a control that has no PerformClick, as the mouse does.</summary>
+    Public Sub Tikla(ByVal c As Control)
+        c.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Pumps the UI thread's messages for a while.</summary>
     Public Sub Pump(Optional ByVal ms As Integer = 300)
         Dim bitis As Date = Now.AddMilliseconds(ms)
