@@ -200,6 +200,100 @@ Partial Public Class Form1
         Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm")
     End Sub
 
+    Private Sub GörünümToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GörünümToolStripMenuItem.Click
+        ListeToolStripMenuItem.Checked = My.Settings.liste
+        BüyükSimgelerToolStripMenuItem.Checked = Not My.Settings.liste
+    End Sub
+
+    Private Sub ListeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ListeToolStripMenuItem.Click
+        My.Settings.liste = True
+        My.Settings.Save()
+        ListView1.View = View.List
+    End Sub
+
+    Private Sub BüyükSimgelerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BüyükSimgelerToolStripMenuItem.Click
+        My.Settings.liste = False
+        My.Settings.Save()
+        ımageList1.ImageSize = New Drawing.Size(16, 16)
+        ListView1.View = View.LargeIcon
+    End Sub
+
+    Private Sub YazıTipiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YazıTipiToolStripMenuItem.Click
+        If FontDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        My.Settings.font = FontDialog1.Font
+        My.Settings.Save()
+        ListView1.Font = My.Settings.font
+    End Sub
+
+    Private Sub YazRengiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YazRengiToolStripMenuItem.Click
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        My.Settings.renk = ColorDialog1.Color
+        My.Settings.Save()
+        ListView1.ForeColor = My.Settings.renk
+    End Sub
+
+    ''' <summary>
+    ''' The defaults are the settings' own default values.
+    ''' </summary>
+    Private Sub VarsayılanYazıTipiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VarsayılanYazıTipiToolStripMenuItem.Click
+        My.Settings.font = New System.Configuration.SettingsPropertyValue(My.Settings.Properties("font")).PropertyValue
+        My.Settings.Save()
+        ListView1.Font = My.Settings.font
+    End Sub
+
+    Private Sub VarsayılanYazıRengiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VarsayılanYazıRengiToolStripMenuItem.Click
+        My.Settings.renk = New System.Configuration.SettingsPropertyValue(My.Settings.Properties("renk")).PropertyValue
+        My.Settings.Save()
+        ListView1.ForeColor = My.Settings.renk
+    End Sub
+
+    ''' <summary>
+    ''' No border, maximised, no menu; any key brings the window back (Form1_KeyDown).
+    ''' </summary>
+    Private Sub GenişEkranToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GenişEkranToolStripMenuItem.Click
+        Me.FormBorderStyle = FormBorderStyle.None
+        Me.WindowState = FormWindowState.Maximized
+        MenuStrip1.Visible = False
+        cnt.Dock = DockStyle.Fill
+    End Sub
+
+    Private Sub YayınKaydetmeDiziniToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YayınKaydetmeDiziniToolStripMenuItem.Click
+        FolderDialog.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Records the selected channel's address into the record folder, in a file named after the
+    ''' channel and the start time; while a recording runs, stops it.
+    ''' </summary>
+    Private Sub YayınıToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YayınıToolStripMenuItem.Click
+        If BackgroundWorker1.IsBusy Then
+            BackgroundWorker1.CancelAsync()
+            Exit Sub
+        End If
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
+        If FolderDialog.SelectedPath = "" Then YayınKaydetmeDiziniToolStripMenuItem.PerformClick()
+        If FolderDialog.SelectedPath = "" Then Exit Sub
+        Dim sel As Integer = ListView1.SelectedIndices(0)
+        Dim adres As String = ListView2.Items(sel).Text
+        kayitBasi = Now
+        Dim dosya As String = Path.Combine(FolderDialog.SelectedPath, ListView1.Items(sel).Text & " " & kayitBasi.ToString("yyyy-MM-dd HH.mm.ss") & Path.GetExtension(adres))
+        BackgroundWorker1.RunWorkerAsync({adres, dosya})
+        Timer2.Start()
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        save.Kaydet(e.Argument(0), e.Argument(1), BackgroundWorker1)
+    End Sub
+
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
+        If BackgroundWorker1.IsBusy Then
+            Label1.Text = (Now - kayitBasi).ToString("hh\:mm\:ss")
+        Else
+            Label1.Text = ""
+            Timer2.Stop()
+        End If
+    End Sub
+
     Private Sub SohbetToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SohbetToolStripMenuItem.Click
         WebBrowser1.Navigate("http://chat.example")
     End Sub

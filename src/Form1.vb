@@ -32,6 +32,7 @@ Partial Public Class Form1
     Public oyun, Mouse, tvicon, FavoritesMode, mych, ScrollBarsOn As Boolean
     Public TimeStart, TimeEnd As Integer
     Public liste, liste2 As New Collection
+    Dim kayitBasi As Date
 
     ''' <summary>
     ''' InitializeComponent creates the controls, and the Friend WithEvents fields stay Nothing

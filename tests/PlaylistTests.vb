@@ -67,6 +67,7 @@ Public Class PlaylistTests
     Public Sub SavedPlaylistLoadsBackAndFilesAreDeleted()
         Ui.Run(Sub()
                    Dim p As Form6 = Ac()
+                   File.Delete("liste.txt")
                    p.SaveFileDialog1.FileName = Path.GetFullPath("liste.txt")
                    Ui.Answer()
                    p.Button3.PerformClick()

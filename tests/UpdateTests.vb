@@ -81,4 +81,31 @@ Public Class UpdateTests
                                  "Kanal D", "http://media-host.example/live/kanald.html*"}, File.ReadAllLines("c:/users/demo/desktop/dosya.txt"))
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub RecordingWritesTheServedStreamAndRecordStopsIt()
+        Ui.Run(Sub()
+                   ChannelTests.KanalDosyasi("tv.dat", "TRT 1", "http://media-host.example/live/trt1.ts")
+                   Dim f As Form1 = MyProject.Forms.Form1
+                   f.Show()
+                   ChannelTests.Sec(f, "GENERAL")
+                   f.ListView1.Items(0).Selected = True
+                   f.FolderDialog.SelectedPath = Directory.CreateDirectory("kayit").FullName
+                   For Each eski In Directory.GetFiles("kayit")
+                       File.Delete(eski)
+                   Next
+                   f.YayınıToolStripMenuItem.PerformClick()
+                   f.YayınıToolStripMenuItem.PerformClick()
+                   Ui.Pump(1500)
+                   Assert.Equal(0, New FileInfo(Directory.GetFiles("kayit").Single()).Length)
+                   File.Delete(Directory.GetFiles("kayit").Single())
+                   f.YayınıToolStripMenuItem.PerformClick()
+                   Ui.Pump(1500)
+                   Dim kayit As String = Directory.GetFiles("kayit").Single()
+                   Assert.Matches("TRT 1 [0-9 .-]+\.ts$", kayit)
+                   Assert.Equal(File.ReadAllBytes("../../../../stubs/www/media-host.example/live/trt1.ts"), File.ReadAllBytes(kayit))
+                   Assert.False(f.Timer2.Enabled)
+                   Assert.Equal("", f.Label1.Text)
+               End Sub)
+    End Sub
 End Class
