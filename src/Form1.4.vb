@@ -299,10 +299,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub İletişimToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles İletişimToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("http://software.example/p/contact-us.html")
+        System.Diagnostics.Process.Start("xdg-open", "http://software.example/p/contact-us.html")
     End Sub
 
     Private Sub HomeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HomeToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("http://software.example")
+        System.Diagnostics.Process.Start("xdg-open", "http://software.example")
     End Sub
 End Class

@@ -57,4 +57,10 @@ Public Class ScreenTests
                    Assert.Equal(DockStyle.None, f.WebBrowser2.Dock)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub HomePageGoesToTheSystemsUrlOpener()
+        Environment.SetEnvironmentVariable("BROWSER", "true")
+        Ui.Run(Sub() Ui.Tikla(Ana().PictureBox6))
+    End Sub
 End Class
