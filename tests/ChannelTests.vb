@@ -60,6 +60,10 @@ Public Class ChannelTests
                    Assert.Equal("http://tv.example/trt1.m3u8", f.Player.URL)
                    Assert.True(f.Player.Visible)
                    Assert.False(f.WebBrowser2.Visible)
+                   f.Mouse = True
+                   ' Down as the message loop hands it on (WM_KEYDOWN), after a click set Mouse.
+                   f.ListView1.PreProcessControlMessage(Message.Create(f.ListView1.Handle, &H100, New IntPtr(Keys.Down), IntPtr.Zero))
+                   Assert.True(f.WebBrowser2.Visible)
                End Sub)
     End Sub
 

@@ -10,6 +10,11 @@ Public Class MainWindowTests
                    Assert.False(f.BağlantılarToolStripMenuItem.Visible)
                    Assert.Equal("PLAY", MyProject.Forms.Form6.tt.GetToolTip(MyProject.Forms.Form6.PictureBox1))
                    Assert.Equal(MySettings.Default.ares, f.Player.URL)
+                   Ui.Answer("http://tv.example/a.m3u8")
+                   f.UrlAçToolStripMenuItem.PerformClick()
+                   Ui.Answer("")
+                   f.UrlAçToolStripMenuItem.PerformClick()
+                   Assert.Equal("http://tv.example/a.m3u8", f.Player.URL)
 
                    f.CanlıTvToolStripMenuItem.PerformClick()
                    Assert.True(MyProject.Forms.hakkında.Visible)

@@ -20,6 +20,7 @@ Public Class ScreenTests
                    MySettings.Default.Reload()
                    MyProject.Forms.Form1 = Nothing
                    f = Ana()
+                   Assert.Equal("intro.jpg", f.Player.URL)
                    Assert.Equal(View.LargeIcon, f.ListView1.View)
                    Assert.Equal(12, f.ListView1.Font.Size)
                    f.ListeToolStripMenuItem.PerformClick()
@@ -55,6 +56,8 @@ Public Class ScreenTests
                    Assert.Equal(DockStyle.Fill, f.WebBrowser2.Dock)
                    f.TarayıcıToolStripMenuItem.PerformClick()
                    Assert.Equal(DockStyle.None, f.WebBrowser2.Dock)
+                   Assert.False(f.oyun)
+                   Assert.InRange(f.Player.Right, 0, f.ClientSize.Width)
                End Sub)
     End Sub
 

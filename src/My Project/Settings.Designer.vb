@@ -59,6 +59,14 @@ Namespace My
                 Me("ares") = value
             End Set
         End Property
+
+        Protected Overrides Sub OnSettingsSaving(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CancelEventArgs)
+            ' Mono saves a setting that was only read as an empty value, so each is set to itself.
+            For Each value As Global.System.Configuration.SettingsPropertyValue In Me.PropertyValues
+                value.PropertyValue = value.PropertyValue
+            Next
+            MyBase.OnSettingsSaving(sender, e)
+        End Sub
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
