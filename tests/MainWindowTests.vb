@@ -2,6 +2,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub Form1LoadsItsTitleMenusAndStartImageAndOpensItsWindows()
         Ui.Run(Sub()
+                   MyProject.Forms.Form1 = Nothing
                    Dim f As Form1 = MyProject.Forms.Form1
                    f.Show()
                    Assert.Equal("Advanced Tv Player", f.Text)

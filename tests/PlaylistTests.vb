@@ -67,13 +67,15 @@ Public Class PlaylistTests
     Public Sub SavedPlaylistLoadsBackAndFilesAreDeleted()
         Ui.Run(Sub()
                    Dim p As Form6 = Ac()
-                   File.Delete("liste.txt")
-                   p.SaveFileDialog1.FileName = Path.GetFullPath("liste.txt")
+                   ' A folder without pictures: Mono's file dialog deadlocks when it closes while it makes thumbnails.
+                   Dim liste As String = Path.Combine(Directory.CreateDirectory("listeler").FullName, "liste.txt")
+                   File.Delete(liste)
+                   p.SaveFileDialog1.FileName = liste
                    Ui.Answer()
                    p.Button3.PerformClick()
                    p.Button6.PerformClick()
                    Assert.Empty(p.ListBox1.Items)
-                   p.OpenFileDialog2.FileName = Path.GetFullPath("liste.txt")
+                   p.OpenFileDialog2.FileName = liste
                    Ui.Answer()
                    p.Button4.PerformClick()
                    Assert.Equal(Dosyalar, p.ListBox1.Items.Cast(Of String))

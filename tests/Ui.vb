@@ -44,10 +44,10 @@ Public Module Ui
         c.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Pumps the UI thread's messages for a while.</summary>
-    Public Sub Pump(Optional ByVal ms As Integer = 300)
+    ''' <summary>Pumps the UI thread's messages for a while, or until bitti gives True.</summary>
+    Public Sub Pump(Optional ByVal ms As Integer = 300, Optional ByVal bitti As Func(Of Boolean) = Nothing)
         Dim bitis As Date = Now.AddMilliseconds(ms)
-        Do While Now < bitis
+        Do While Now < bitis AndAlso (bitti Is Nothing OrElse Not bitti())
             Application.DoEvents()
             Thread.Sleep(10)
         Loop

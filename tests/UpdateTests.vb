@@ -96,11 +96,11 @@ Public Class UpdateTests
                    Next
                    f.YayınıToolStripMenuItem.PerformClick()
                    f.YayınıToolStripMenuItem.PerformClick()
-                   Ui.Pump(1500)
+                   Ui.Pump(10000, Function() Not f.Timer2.Enabled)
                    Assert.Equal(0, New FileInfo(Directory.GetFiles("kayit").Single()).Length)
                    File.Delete(Directory.GetFiles("kayit").Single())
                    f.YayınıToolStripMenuItem.PerformClick()
-                   Ui.Pump(1500)
+                   Ui.Pump(10000, Function() Not f.Timer2.Enabled)
                    Dim kayit As String = Directory.GetFiles("kayit").Single()
                    Assert.Matches("TRT 1 [0-9 .-]+\.ts$", kayit)
                    Assert.Equal(File.ReadAllBytes("../../../../stubs/www/media-host.example/live/trt1.ts"), File.ReadAllBytes(kayit))
