@@ -9,9 +9,11 @@ Public Class UpdateTests
     Shared Sub New()
         Dim sunucu As New Threading.Thread(Sub() Server.Main({"8766", Path.GetFullPath("../../../../stubs/www")})) With {.IsBackground = True}
         sunucu.Start()
+        ' Already at the server's versions, so a start's update changes no test's channels.
+        File.Copy("../../../../stubs/www/media-host.example/kanal2/guncel.dat", "guncel.dat", True)
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:8766")
-        ' UrlExists leaves its response open, one connection a start; here one process starts twice.
-        ServicePointManager.DefaultConnectionLimit = 4
+        ' UrlExists leaves its response open, one connection a start: above the tests' Form1 starts.
+        ServicePointManager.DefaultConnectionLimit = 100
     End Sub
 
     Private Shared Function Kanallar(ByVal dosya As String) As String()
