@@ -1,6 +1,7 @@
 ' Stand-in for Windows Media Player's ActiveX control (AxWMPLib, WMPLib), which does not exist
 ' here. It renders nothing: it keeps the URL and the play state, raises PlayStateChange as the
-' program's calls change them, and paints both so a screen shows what it plays.
+' program's calls change them, and paints both so a screen shows what it plays. In full screen it
+' takes every key of the program, as the real full-screen window does, and raises KeyDownEvent.
 Imports System.Drawing
 Imports System.Windows.Forms
 
@@ -40,6 +41,7 @@ Namespace AxWMPLib
 
     Public Class AxWindowsMediaPlayer
         Inherits Control
+        Implements IMessageFilter
 
         Public Event PlayStateChange As EventHandler(Of _WMPOCXEvents_PlayStateChangeEvent)
         Public Event KeyDownEvent As EventHandler(Of _WMPOCXEvents_KeyDownEvent)
@@ -77,6 +79,8 @@ Namespace AxWMPLib
                 Return tam
             End Get
             Set(ByVal value As Boolean)
+                If value AndAlso Not tam Then Application.AddMessageFilter(Me)
+                If tam AndAlso Not value Then Application.RemoveMessageFilter(Me)
                 tam = value
                 Invalidate()
             End Set
@@ -99,6 +103,13 @@ Namespace AxWMPLib
             MyBase.OnKeyDown(e)
             RaiseEvent KeyDownEvent(Me, New _WMPOCXEvents_KeyDownEvent(CShort(e.KeyValue), CShort(CInt(e.Modifiers) >> 16)))
         End Sub
+
+        ''' <summary>While in full screen, a key pressed anywhere (WM_KEYDOWN) is the player's own.</summary>
+        Private Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            If m.Msg <> &H100 Then Return False
+            OnKeyDown(New KeyEventArgs(CType(m.WParam.ToInt32(), Keys) Or ModifierKeys))
+            Return True
+        End Function
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             e.Graphics.Clear(Color.Black)

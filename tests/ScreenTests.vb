@@ -48,6 +48,19 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub PlayerFullScreenTakesTheNextKeyOfTheProgram()
+        Ui.Run(Sub()
+                   Dim f As Form1 = Ana()
+                   f.Player.URL = "a.mp4"
+                   Ui.Tikla(f.PictureBox1)
+                   Assert.True(f.Player.fullScreen)
+                   ' The message loop hands each message it takes to the filters first.
+                   Assert.True(Application.FilterMessage(Message.Create(f.ListView1.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)))
+                   Assert.False(f.Player.fullScreen)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub GameFullScreenKeepsTheKeysUntilBrowserClosesIt()
         Ui.Run(Sub()
                    Dim f As Form1 = Ana()
