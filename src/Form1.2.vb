@@ -29,8 +29,8 @@ Partial Public Class Form1
             sr.Close()
             For i As Integer = 1 To UpdateFiles.Count
                 ky1 = UpdateFiles(i).ToString().Split(" ")
-                ky2 = Updates2(i).ToString().Split(" ")
-                If CInt(ky1(1)) > CInt(ky2(1)) AndAlso IsInsideAppFolder(ky1(0).Trim) Then
+                ky2 = If(i <= Updates2.Count, Updates2(i).ToString(), "").Split(" ")
+                If ky1.Length > 1 AndAlso (ky2.Length < 2 OrElse CInt(ky1(1)) > CInt(ky2(1))) AndAlso IsInsideAppFolder(ky1(0).Trim) Then
                     Downloads.Add(ky1(0).Trim)
                 End If
             Next

@@ -100,7 +100,7 @@ Partial Public Class Form1
 
     Private Sub kanalyaz(ByVal kadi As String)
         Dim belge As Integer = 1
-        Dim Filee As New System.IO.FileStream("C:\Users\Editor\Desktop\" & kadi, System.IO.FileMode.Create)
+        Dim Filee As New System.IO.FileStream(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & kadi, System.IO.FileMode.Create)
         Dim Yaz As New StreamWriter(DirectCast(Filee, Stream), Encoding.GetEncoding(28599))
         For Each eleman In klist
             ' Line breaks go only between elements, so the file has no trailing break.
@@ -118,10 +118,11 @@ Partial Public Class Form1
     ''' network failures all give False.
     ''' </summary>
     Private Function UrlExists(ByVal url As String) As Boolean
-        Dim remoteURI As WebRequest = WebRequest.Create(url)
+        Dim remoteURI As WebRequest
         Try
             remoteURI = WebRequest.Create(url)
             Dim webresponse As HttpWebResponse = CType(remoteURI.GetResponse(), HttpWebResponse)
+            webresponse.Close()
             Return True
         Catch ex As Exception
             Return False

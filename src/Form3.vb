@@ -57,16 +57,16 @@ Public Class Form3
     Private Sub m3u8()
         Dim text As String = TextBox1.Text
         Dim lastslash As Integer = text.LastIndexOf("/")
-        Dim sub1 As String = text.Substring(0, lastslash)
+        Dim sub1 As String = text.Substring(0, Math.Max(lastslash, 0))
         Dim str() As String = text.Split("/")
         Dim changed As String
         Dim changed1 As String
         changed = sub1
         changed1 = str(str.Length - 1)
 
-        ' The whole address goes into file=, unlike the rtmp branch, which splits it.
+        ' The whole address goes into file=, escaped, unlike the rtmp branch, which splits it.
         url = Application.StartupPath + "\pl2.swf?provider=pl.swf&autostart=1&stretching=exactfit&backcolor=282828&frontcolor=808080&" + _
-         "file=" + TextBox1.Text
+         "file=" + Uri.EscapeDataString(TextBox1.Text)
 
         Form1.WebBrowser2.Size = New Size(656, 491)
         Dim derz As String = Strings.Left(url, url.Length - 1)

@@ -114,7 +114,7 @@ Public Class ChannelTests
                    f3.Button2.PerformClick()
                    Sec(f, "MY CHANNELS")
                    Assert.Equal({"Benim"}, Adlar(f))
-                   Assert.EndsWith("file=http://tv.example/live/kanal.m3u8*", f.ListView2.Items(0).Text)
+                   Assert.EndsWith("file=http%3A%2F%2Ftv.example%2Flive%2Fkanal.m3u8*", f.ListView2.Items(0).Text)
                    Assert.True(f.KanalıSilToolStripMenuItem.Enabled)
                    f.ListView1.Items(0).Selected = True
                    f.KanalıSilToolStripMenuItem.PerformClick()
@@ -161,10 +161,17 @@ Public Class ChannelTests
                    Ui.Pump(3400)
                    Assert.True(f.ListView1.Items(2).Selected)
                    Assert.Equal(New Size(926, 650), f.WebBrowser2.Size)
+                   f.TextBox1.Focus()
+                   Ui.Pump(100)
+                   f.TextBox1.Text = "S"
+                   Ui.Pump(3400)
+                   Assert.True(f.ListView1.Items(0).Selected)
                    seen = Ui.Answer()
                    Ui.Pump(3400)
                    Assert.Contains("Completed", seen.Single())
                    Assert.False(f.Timer1.Enabled)
+                   Assert.Equal(1000, f.Timer1.Interval)
+                   f.TextBox1.Text = ""
                    f.OtomatikGözAtmaDurdurToolStripMenuItem.PerformClick()
                    Assert.Equal(1000, f.Timer1.Interval)
                End Sub)

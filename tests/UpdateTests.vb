@@ -12,8 +12,6 @@ Public Class UpdateTests
         ' Already at the server's versions, so a start's update changes no test's channels.
         File.Copy("../../../../stubs/www/media-host.example/kanal2/guncel.dat", "guncel.dat", True)
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:8766")
-        ' UrlExists leaves its response open, one connection a start: above the tests' Form1 starts.
-        ServicePointManager.DefaultConnectionLimit = 100
     End Sub
 
     Private Shared Function Kanallar(ByVal dosya As String) As String()
@@ -35,7 +33,7 @@ Public Class UpdateTests
     <Fact>
     Public Sub StartTakesTheNewerFilesInTurnThenNothing()
         Ui.Run(Sub()
-                   File.WriteAllText("guncel.dat", "guncel.dat 0" & vbCrLf & "tv.dat 1" & vbCrLf & "oyun.dat 0")
+                   File.WriteAllText("guncel.dat", "guncel.dat 0" & vbCrLf & "tv.dat 1")
                    ChannelTests.KanalDosyasi("tv.dat", "Yerel", "http://yerel.example/*")
                    File.Delete("oyun.dat")
                    Dim f As Form1 = Baslat()
@@ -74,13 +72,13 @@ Public Class UpdateTests
     Public Sub ChannelFileBuilderWritesBothCases()
         Ui.Run(Sub()
                    Dim f As Form1 = ChannelTests.Genel()
-                   Directory.CreateDirectory("c:/users/demo/desktop")
-                   File.Delete("c:/users/demo/desktop/dosya.txt")
+                   Dim dosya As String = Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop)).FullName & "/dosya.txt"
+                   File.Delete(dosya)
                    Dim seen = Ui.Answer()
                    f.Button1.PerformClick()
                    Assert.Contains("Completed", seen.Single())
                    Assert.Equal({"TRT 1", "http://media-host.example/live/trt1.ts", "Show TV", "http://media-host.example/live/showtv.html*",
-                                 "Kanal D", "http://media-host.example/live/kanald.html*"}, File.ReadAllLines("c:/users/demo/desktop/dosya.txt"))
+                                 "Kanal D", "http://media-host.example/live/kanald.html*"}, File.ReadAllLines(dosya))
                End Sub)
     End Sub
 
