@@ -54,7 +54,7 @@ Partial Public Class Form1
             Downloader.DownloadFileAsync(New Uri(server & Downloads(dsay)), Downloads(dsay))
         Else
             Label3.Visible = False
-            ComboBox1_SelectedIndexChanged(ComboBox2, EventArgs.Empty)
+            ComboBox2_SelectedIndexChanged(ComboBox2, EventArgs.Empty)
         End If
     End Sub
     Private Function IsInsideAppFolder(ByVal name As String) As Boolean
