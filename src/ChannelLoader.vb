@@ -47,8 +47,8 @@ Public Class ChannelLoader
             Exit Sub
         End If
         Dim ayar As String() = url.Substring(yer + 1).Split("/"c)
-        Form1.TimeStart = CInt(ayar(0))
-        Form1.TimeEnd = CInt(ayar(1))
+        Form1.ScrollX = CInt(ayar(0))
+        Form1.ScrollY = CInt(ayar(1))
         Form1.ScrollBarsOn = ayar(4) <> "off"
         Form1.Player.Ctlcontrols.stop()
         Form1.Player.Visible = False

@@ -30,7 +30,7 @@ Partial Public Class Form1
     Dim cname As New Collection
     Public ChannelId As String
     Public oyun, Mouse, tvicon, FavoritesMode, mych, ScrollBarsOn As Boolean
-    Public TimeStart, TimeEnd As Integer
+    Public ScrollX, ScrollY As Integer
     Public liste, liste2 As New Collection
     Dim kayitBasi As Date
 

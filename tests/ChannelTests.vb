@@ -52,7 +52,7 @@ Public Class ChannelTests
                    Assert.False(f.Player.Visible)
                    f.ListView1.Items(2).Selected = True
                    Assert.Equal(New Size(926, 650), f.WebBrowser2.Size)
-                   Assert.Equal({40, 250}, {f.TimeStart, f.TimeEnd})
+                   Assert.Equal({40, 250}, {f.ScrollX, f.ScrollY})
                    Assert.False(f.ScrollBarsOn)
                    Dim seen = Ui.Answer()
                    f.ListView1.Items(0).Selected = True
