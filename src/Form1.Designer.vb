@@ -62,7 +62,7 @@ Partial Class Form1
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.ListView1 = New System.Windows.Forms.ListView()
         Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader()
-        Me.ımageList1 = New System.Windows.Forms.ImageList(Me.components)
+        Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.Button1 = New System.Windows.Forms.Button()
         Me.ListView2 = New System.Windows.Forms.ListView()
         Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader()
@@ -340,12 +340,12 @@ Partial Class Form1
         Me.ListView1.Font = New System.Drawing.Font("Verdana", 8.25!)
         Me.ListView1.ForeColor = System.Drawing.Color.Black
         Me.ListView1.HideSelection = False
-        Me.ListView1.LargeImageList = Me.ımageList1
+        Me.ListView1.LargeImageList = Me.ImageList1
         Me.ListView1.Location = New System.Drawing.Point(12, 88)
         Me.ListView1.MultiSelect = False
         Me.ListView1.Name = "ListView1"
         Me.ListView1.Size = New System.Drawing.Size(330, 610)
-        Me.ListView1.SmallImageList = Me.ımageList1
+        Me.ListView1.SmallImageList = Me.ImageList1
         Me.ListView1.TabIndex = 3
         Me.ListView1.UseCompatibleStateImageBehavior = False
         Me.ListView1.View = System.Windows.Forms.View.List
@@ -354,11 +354,11 @@ Partial Class Form1
         '
         Me.ColumnHeader1.Width = 300
         '
-        'ımageList1
+        'ImageList1
         '
-        Me.ımageList1.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
-        Me.ımageList1.ImageSize = New System.Drawing.Size(32, 32)
-        Me.ımageList1.TransparentColor = System.Drawing.Color.Transparent
+        Me.ImageList1.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
+        Me.ImageList1.ImageSize = New System.Drawing.Size(32, 32)
+        Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
         '
         'Button1
         '
@@ -589,7 +589,7 @@ Partial Class Form1
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ımageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents ListView2 As System.Windows.Forms.ListView
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader

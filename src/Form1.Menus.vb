@@ -215,7 +215,7 @@ Partial Public Class Form1
     Private Sub BüyükSimgelerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BüyükSimgelerToolStripMenuItem.Click
         My.Settings.liste = False
         My.Settings.Save()
-        ımageList1.ImageSize = New Drawing.Size(16, 16)
+        ImageList1.ImageSize = New Drawing.Size(16, 16)
         ListView1.View = View.LargeIcon
     End Sub
 
