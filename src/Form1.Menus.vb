@@ -29,7 +29,6 @@ Partial Public Class Form1
     Private Sub ManuelGüncellemeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ManuelGüncellemeToolStripMenuItem.Click
         WebBrowser1.Visible = False
         OpenDialog.Filter = "Update File |*.upd;|Tümü (*.*)|*.*"
-        Dim deger As Boolean = False
         If OpenDialog.ShowDialog = DialogResult.OK Then
             If OpenDialog.FileName = "" Then Exit Sub
             Try
@@ -41,17 +40,17 @@ Partial Public Class Form1
                 Dim dd1 As Integer
                 For dd1 = 0 To dosya.Length - 1 Step +1
                     d1 = dosya(dd1)
-                    If d1.ToString.Contains("guncel") Then
+                    If d1.Contains("guncel") Then
                     Else
                         IO.File.Delete(d1)
                     End If
                 Next
             Catch ex As UnauthorizedAccessException
             End Try
-            Dim yol As New System.IO.FileStream(OpenDialog.FileName, System.IO.FileMode.Open)
+            Dim kaynak As New System.IO.FileStream(OpenDialog.FileName, System.IO.FileMode.Open)
             ' Code page 28599 is ISO-8859-9, the same encoding used when channel files are
             ' written.
-            Dim okuyucu As New StreamReader(DirectCast(yol, Stream), Encoding.GetEncoding(28599))
+            Dim okuyucu As New StreamReader(kaynak, Encoding.GetEncoding(28599))
             Dim filay As String
             Dim der As Integer
             Do While Not okuyucu.Peek() = -1
@@ -70,7 +69,7 @@ Partial Public Class Form1
                         ' Append mode creates the file if it does not exist. The file is reopened
                         ' and closed for every line.
                         Dim filera As New System.IO.FileStream(hedef, System.IO.FileMode.Append)
-                        Dim maalSer As New StreamWriter(DirectCast(filera, Stream), Encoding.GetEncoding(28599))
+                        Dim maalSer As New StreamWriter(filera, Encoding.GetEncoding(28599))
                         If der = 0 Then
                             maalSer.Write(vbNewLine)
                         End If
@@ -101,7 +100,7 @@ Partial Public Class Form1
     Private Sub kanalyaz(ByVal kadi As String)
         Dim belge As Integer = 1
         Dim Filee As New System.IO.FileStream(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & kadi, System.IO.FileMode.Create)
-        Dim Yaz As New StreamWriter(DirectCast(Filee, Stream), Encoding.GetEncoding(28599))
+        Dim Yaz As New StreamWriter(Filee, Encoding.GetEncoding(28599))
         For Each eleman In klist
             ' Line breaks go only between elements, so the file has no trailing break.
             If belge = 0 Then
@@ -150,7 +149,7 @@ Partial Public Class Form1
                 Exit Sub
             End If
             Dim f11 As New System.IO.FileStream(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm\mych.dat", System.IO.FileMode.Create)
-            Dim fyetkiliSay As New StreamWriter(DirectCast(f11, Stream), Encoding.GetEncoding(28599))
+            Dim fyetkiliSay As New StreamWriter(f11, Encoding.GetEncoding(28599))
             Dim sel As Integer
             sel = ListView1.SelectedIndices(0)
             ' Collection is 1-based while SelectedIndices is 0-based, hence it - 1. Each kept

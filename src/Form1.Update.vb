@@ -5,7 +5,7 @@ Imports System.Xml.Serialization
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
     Private Sub Guncelle()
-        If UrlExists(server & "guncel.dat").ToString = False Then
+        If Not UrlExists(server & "guncel.dat") Then
             Exit Sub
         End If
         On Error GoTo 1

@@ -16,16 +16,12 @@ Public Class Form3
         If TextBox1.Text.Contains("rtmp") Then
             Dim text As String = TextBox1.Text
             Dim lastslash As Integer = text.LastIndexOf("/")
-            Dim sub1 As String = text.Substring(0, lastslash)
+            Dim sunucu As String = text.Substring(0, lastslash)
             Dim str() As String = text.Split("/")
-            Dim changed As String
-            Dim changed1 As String
-            changed = sub1
-            changed1 = str(str.Length - 1)
-            url = Application.StartupPath + "\pl2.swf?file=" + changed1 + "&controlbar=over&streamer=" + changed + "&skin=dangdang.swf&autostart=true&controlbar=over&" + _
+            Dim yayin As String = str(str.Length - 1)
+            url = Application.StartupPath + "\pl2.swf?file=" + yayin + "&controlbar=over&streamer=" + sunucu + "&skin=dangdang.swf&autostart=true&controlbar=over&" + _
             "stretching=exactfit&backcolor=282828&frontcolor=808080&"
             Form1.WebBrowser2.Size = New Size(656, 491)
-            Dim derz As String = Strings.Left(url, url.Length - 1)
             Form1.Player.Ctlcontrols.stop()
             Form1.Player.Visible = False
             Form1.WebBrowser2.Visible = True
@@ -55,21 +51,11 @@ Public Class Form3
 
     End Sub
     Private Sub m3u8()
-        Dim text As String = TextBox1.Text
-        Dim lastslash As Integer = text.LastIndexOf("/")
-        Dim sub1 As String = text.Substring(0, Math.Max(lastslash, 0))
-        Dim str() As String = text.Split("/")
-        Dim changed As String
-        Dim changed1 As String
-        changed = sub1
-        changed1 = str(str.Length - 1)
-
         ' The whole address goes into file=, escaped, unlike the rtmp branch, which splits it.
         url = Application.StartupPath + "\pl2.swf?provider=pl.swf&autostart=1&stretching=exactfit&backcolor=282828&frontcolor=808080&" + _
          "file=" + Uri.EscapeDataString(TextBox1.Text)
 
         Form1.WebBrowser2.Size = New Size(656, 491)
-        Dim derz As String = Strings.Left(url, url.Length - 1)
         Form1.Player.Ctlcontrols.stop()
         Form1.Player.Visible = False
         Form1.WebBrowser2.Visible = True
@@ -92,7 +78,7 @@ Public Class Form3
         ' Append creates mych.dat if missing. Each entry is two encrypted lines, name then
         ' address, the pairing Form1 relies on when removing a channel.
         Dim f11 As New System.IO.FileStream(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm\mych.dat", System.IO.FileMode.Append)
-        Dim fyetkiliSay As New StreamWriter(DirectCast(f11, Stream), Encoding.GetEncoding(28599))
+        Dim fyetkiliSay As New StreamWriter(f11, Encoding.GetEncoding(28599))
         fyetkiliSay.WriteLine(sifre.sifrele(TextBox2.Text, "CHANNEL_FILE_KEY"))
         If Not CheckBox1.Checked Then
             fyetkiliSay.WriteLine(sifre.sifrele(url + "*", "CHANNEL_FILE_KEY"))
