@@ -68,14 +68,14 @@ Partial Public Class Form1
                     If hedef IsNot Nothing Then
                         ' Append mode creates the file if it does not exist. The file is reopened
                         ' and closed for every line.
-                        Dim filera As New System.IO.FileStream(hedef, System.IO.FileMode.Append)
-                        Dim maalSer As New StreamWriter(filera, Encoding.GetEncoding(28599))
+                        Dim akis As New System.IO.FileStream(hedef, System.IO.FileMode.Append)
+                        Dim yazici As New StreamWriter(akis, Encoding.GetEncoding(28599))
                         If der = 0 Then
-                            maalSer.Write(vbNewLine)
+                            yazici.Write(vbNewLine)
                         End If
-                        maalSer.Write(filay)
+                        yazici.Write(filay)
                         der = 0
-                        maalSer.Close()
+                        yazici.Close()
                     End If
                 End If
             Loop
@@ -99,8 +99,8 @@ Partial Public Class Form1
 
     Private Sub kanalyaz(ByVal kadi As String)
         Dim belge As Integer = 1
-        Dim Filee As New System.IO.FileStream(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & kadi, System.IO.FileMode.Create)
-        Dim Yaz As New StreamWriter(Filee, Encoding.GetEncoding(28599))
+        Dim akis As New System.IO.FileStream(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & kadi, System.IO.FileMode.Create)
+        Dim Yaz As New StreamWriter(akis, Encoding.GetEncoding(28599))
         For Each eleman In klist
             ' Line breaks go only between elements, so the file has no trailing break.
             If belge = 0 Then
@@ -131,37 +131,37 @@ Partial Public Class Form1
     Private Sub KanalıSilToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KanalıSilToolStripMenuItem.Click
         If ListView1.SelectedItems.Count > 0 Then
             Dim it As Integer
-            Dim okulorg As New Collection
-            Dim okulperf As New Collection
-            ' okulorg and okulperf are index-aligned, so ListView2 needs at least as many items as
+            Dim adlar As New Collection
+            Dim adresler As New Collection
+            ' adlar and adresler are index-aligned, so ListView2 needs at least as many items as
             ' ListView1.
             For it = 0 To ListView1.Items.Count - 1 Step +1
-                okulorg.Add(ListView1.Items.Item(it).Text)
+                adlar.Add(ListView1.Items.Item(it).Text)
             Next
             For it = 0 To ListView2.Items.Count - 1 Step +1
-                okulperf.Add(ListView2.Items.Item(it).Text)
+                adresler.Add(ListView2.Items.Item(it).Text)
             Next
             ' Removing the last remaining channel deletes mych.dat instead of leaving it empty.
-            If okulorg.Count = 1 Then
+            If adlar.Count = 1 Then
                 System.IO.File.Delete(System.Environment.GetFolderPath(System.Environment.SpecialFolder.ApplicationData) & "\Tvm\mych.dat")
                 mych = True
                 list.Getir("oyun.dat")
                 Exit Sub
             End If
-            Dim f11 As New System.IO.FileStream(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm\mych.dat", System.IO.FileMode.Create)
-            Dim fyetkiliSay As New StreamWriter(f11, Encoding.GetEncoding(28599))
+            Dim akis As New System.IO.FileStream(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm\mych.dat", System.IO.FileMode.Create)
+            Dim yazici As New StreamWriter(akis, Encoding.GetEncoding(28599))
             Dim sel As Integer
             sel = ListView1.SelectedIndices(0)
             ' Collection is 1-based while SelectedIndices is 0-based, hence it - 1. Each kept
             ' channel is written as two encrypted lines, name then address.
-            For it = 1 To okulorg.Count Step +1
+            For it = 1 To adlar.Count Step +1
                 If it - 1 = sel Then
                 Else
-                    fyetkiliSay.WriteLine(sifre.sifrele(okulorg(it).ToString, "CHANNEL_FILE_KEY"))
-                    fyetkiliSay.WriteLine(sifre.sifrele(okulperf(it).ToString, "CHANNEL_FILE_KEY"))
+                    yazici.WriteLine(sifre.sifrele(adlar(it).ToString, "CHANNEL_FILE_KEY"))
+                    yazici.WriteLine(sifre.sifrele(adresler(it).ToString, "CHANNEL_FILE_KEY"))
                 End If
             Next
-            fyetkiliSay.Close()
+            yazici.Close()
         End If
         mych = True
         list.Getir("oyun.dat")

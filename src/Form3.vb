@@ -77,15 +77,15 @@ Public Class Form3
         End If
         ' Append creates mych.dat if missing. Each entry is two encrypted lines, name then
         ' address, the pairing Form1 relies on when removing a channel.
-        Dim f11 As New System.IO.FileStream(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm\mych.dat", System.IO.FileMode.Append)
-        Dim fyetkiliSay As New StreamWriter(f11, Encoding.GetEncoding(28599))
-        fyetkiliSay.WriteLine(sifre.sifrele(TextBox2.Text, "CHANNEL_FILE_KEY"))
+        Dim akis As New System.IO.FileStream(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm\mych.dat", System.IO.FileMode.Append)
+        Dim yazici As New StreamWriter(akis, Encoding.GetEncoding(28599))
+        yazici.WriteLine(sifre.sifrele(TextBox2.Text, "CHANNEL_FILE_KEY"))
         If Not CheckBox1.Checked Then
-            fyetkiliSay.WriteLine(sifre.sifrele(url + "*", "CHANNEL_FILE_KEY"))
+            yazici.WriteLine(sifre.sifrele(url + "*", "CHANNEL_FILE_KEY"))
         Else
-            fyetkiliSay.WriteLine(sifre.sifrele(url + "<40/250/926/650/off", "CHANNEL_FILE_KEY"))
+            yazici.WriteLine(sifre.sifrele(url + "<40/250/926/650/off", "CHANNEL_FILE_KEY"))
         End If
-        fyetkiliSay.Close()
+        yazici.Close()
         MsgBox("Channel added", MsgBoxStyle.Information)
     End Sub
 
