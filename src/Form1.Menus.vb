@@ -51,20 +51,20 @@ Partial Public Class Form1
             ' Code page 28599 is ISO-8859-9, the same encoding used when channel files are
             ' written.
             Dim okuyucu As New StreamReader(kaynak, Encoding.GetEncoding(28599))
-            Dim filay As String
+            Dim satir As String
             Dim der As Integer
             Do While Not okuyucu.Peek() = -1
-                filay = okuyucu.ReadLine()
-                filay = sifre.sifrecoz(filay, "UPDATE_FILE_KEY")
-                If filay.Contains(".dat") Then
-                    ChannelId = filay
+                satir = okuyucu.ReadLine()
+                satir = sifre.sifrecoz(satir, "UPDATE_FILE_KEY")
+                If satir.Contains(".dat") Then
+                    ChannelFile = satir
                     ' der = 1 marks a freshly selected file, so its first line gets no leading
                     ' line break. Each later line is preceded by one.
                     der = 1
                 Else
                     ' A name that resolves outside the startup folder gives Nothing, and the line
                     ' is dropped.
-                    Dim hedef As String = KanalYolu(ChannelId)
+                    Dim hedef As String = KanalYolu(ChannelFile)
                     If hedef IsNot Nothing Then
                         ' Append mode creates the file if it does not exist. The file is reopened
                         ' and closed for every line.
@@ -73,7 +73,7 @@ Partial Public Class Form1
                         If der = 0 Then
                             yazici.Write(vbNewLine)
                         End If
-                        yazici.Write(filay)
+                        yazici.Write(satir)
                         der = 0
                         yazici.Close()
                     End If

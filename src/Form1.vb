@@ -28,7 +28,7 @@ Partial Public Class Form1
     Public videortmp As Boolean
     Dim klist As New Collection
     Dim cname As New Collection
-    Public ChannelId As String
+    Public ChannelFile As String
     Public oyun, Mouse, tvicon, FavoritesMode, mych, ScrollBarsOn As Boolean
     Public ScrollX, ScrollY As Integer
     Public liste, liste2 As New Collection
